@@ -557,6 +557,7 @@ Partial Public Class FormDemo
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(651, 538)
+        Me.ContextMenu = Me.I
         Me.Controls.Add(Me.Button6)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.HScrollBar1)
