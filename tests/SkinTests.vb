@@ -5,7 +5,7 @@ Public Class SkinTests
     ''' <summary>
     ''' The colour that the shipped skin file, beside the test exe, gives under name.
     ''' </summary>
-    Friend Shared Function SkinColour(ByVal name As String) As Integer
+    Private Shared Function SkinColour(ByVal name As String) As Integer
         Dim file As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Styles", "iTunes", "Normalitunes.ini")
         Dim line As String = IO.File.ReadAllLines(file).First(Function(l) l.StartsWith(name + "="))
         Return ColorTranslator.FromHtml(line.Substring(name.Length + 1)).ToArgb()
@@ -45,8 +45,9 @@ Public Class SkinTests
         Using form As New FormDemo
             form.Show()
             form.TabControl1.SelectedTab = form.TabPage3
+            Dim tabColour As Integer = SkinColour("xtpSkinDialogTab")
             For Each page As TabPage In form.TabControl1.TabPages
-                Assert.Equal(page Is form.TabPage3, page.BackColor.ToArgb() = SkinColour("xtpSkinDialogTab"))
+                Assert.Equal(page Is form.TabPage3, page.BackColor.ToArgb() = tabColour)
             Next
         End Using
     End Sub
