@@ -23,7 +23,7 @@ Partial Public Class FormDemo
     Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem4 As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
-    Friend WithEvents I As System.Windows.Forms.ContextMenu
+    Friend WithEvents ContextMenu1 As System.Windows.Forms.ContextMenu
     Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
     Friend WithEvents FontDialog1 As System.Windows.Forms.FontDialog
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
@@ -108,7 +108,7 @@ Partial Public Class FormDemo
         Me.MenuItem3 = New System.Windows.Forms.MenuItem
         Me.MenuItem4 = New System.Windows.Forms.MenuItem
         Me.MenuItem1 = New System.Windows.Forms.MenuItem
-        Me.I = New System.Windows.Forms.ContextMenu
+        Me.ContextMenu1 = New System.Windows.Forms.ContextMenu
         Me.MenuItem2 = New System.Windows.Forms.MenuItem
         Me.FontDialog1 = New System.Windows.Forms.FontDialog
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
@@ -246,9 +246,9 @@ Partial Public Class FormDemo
         Me.MenuItem1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem4, Me.MenuItem5, Me.MenuItem6})
         Me.MenuItem1.Text = "Item1"
         '
-        'I
+        'ContextMenu1
         '
-        Me.I.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem1, Me.MenuItem2, Me.MenuItem3})
+        Me.ContextMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem1, Me.MenuItem2, Me.MenuItem3})
         '
         'MenuItem2
         '
@@ -557,7 +557,7 @@ Partial Public Class FormDemo
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(651, 538)
-        Me.ContextMenu = Me.I
+        Me.ContextMenu = Me.ContextMenu1
         Me.Controls.Add(Me.Button6)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.HScrollBar1)

@@ -58,10 +58,10 @@ Public Class ButtonTests
     End Sub
 
     <Fact>
-    Public Sub RightClickMenuIsTheContextMenuI()
+    Public Sub RightClickMenuIsTheFormsContextMenu()
         Using form As New FormDemo
             form.Show()
-            Assert.Same(form.I, form.ContextMenu)
+            Assert.Same(form.ContextMenu1, form.ContextMenu)
         End Using
     End Sub
 End Class
